@@ -1,0 +1,3 @@
+Public Class HelpForm1
+
+End Class
