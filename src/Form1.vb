@@ -57,7 +57,7 @@ Public Class Form1
             strOut(0) = " "" "" "
             strOut2(0) = ""
         ElseIf rbText.Checked = True Then
-            strOut(0) = Chr(34) & txtMSG.Text & Chr(34)
+            strOut(0) = Chr(34) & Replace(txtMSG.Text, Chr(34), Chr(34) & Chr(34)) & Chr(34)
             strOut2(0) = txtMSG.Text
         End If
 
@@ -68,7 +68,7 @@ Public Class Form1
             strOut(1) = ", "" "" "
             strOut2(1) = " "
         ElseIf rbTitlebar.Checked = True Then
-            strOut(1) = ", " & Chr(34) & txtTitle.Text & Chr(34)
+            strOut(1) = ", " & Chr(34) & Replace(txtTitle.Text, Chr(34), Chr(34) & Chr(34)) & Chr(34)
             strOut2(1) = txtTitle.Text
         End If
 
@@ -304,6 +304,9 @@ Public Class Form1
             ' then forced to 0 so the count starts again from the true state.
             optcount = 0
             Update_Text_Box()
+        ElseIf optcount = 0 Then
+            ' With no other option box checked, "no options" stays the one choice shown.
+            cbOpt0.Checked = True
         End If
 
     End Sub

@@ -72,9 +72,9 @@ Public Class WizardTests
             Assert.Equal(vbCrLf & vbCrLf & "MessageBox.Show( "" "" , "" "" , 0, 0, 0, 0, False)", form.txtShow.Text)
 
             form.rbText.Checked = True
-            form.txtMSG.Text = "Save changes?"
+            form.txtMSG.Text = "Save ""draft""?"
             form.rbTitlebar.Checked = True
-            form.txtTitle.Text = "Editor"
+            form.txtTitle.Text = "Editor ""A"""
             form.rbYN.Checked = True
             form.rbPic3.Checked = True
             form.rbBP2.Checked = True
@@ -83,7 +83,7 @@ Public Class WizardTests
             form.rbTrue.Checked = True
             form.rbReturn.Checked = True
             Assert.Equal("Dim dlgKeyPress As DialogResult " & vbCrLf & vbCrLf &
-                         "dlgKeyPress = MessageBox.Show(""Save changes?"", ""Editor"", MessageBoxButtons.YesNo, MessageBoxIcon.Question, " &
+                         "dlgKeyPress = MessageBox.Show(""Save """"draft""""?"", ""Editor """"A"""""", MessageBoxButtons.YesNo, MessageBoxIcon.Question, " &
                          "MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign Or MessageBoxOptions.RtlReading , True)",
                          form.txtShow.Text)
         End Using
@@ -100,6 +100,11 @@ Public Class WizardTests
 
             form.cbOpt2.Checked = False
             form.cbOpt4.Checked = False
+            Assert.True(form.cbOpt0.Checked)
+            Assert.EndsWith(", 0, False)", form.txtShow.Text)
+
+            form.cbOpt0.Checked = False
+            form.rbOC.Checked = True
             Assert.True(form.cbOpt0.Checked)
             Assert.EndsWith(", 0, False)", form.txtShow.Text)
 
