@@ -10,7 +10,6 @@ Public Class Form1
     ''' </summary>
     Dim strOut2(9) As String                             'Holds the text from strOut0, strOut1, strOut6, for execution.
     Dim strCmd As String                                 'Holds all of the command peices joined together using join()
-    Dim strMeat As String                                'Holds text from txtMsg textbox to be part of the string asigned to strOut2().
 
     'HOLDS THE VALUES OF THE ACTUAL VALUES OF THE MESSAGE BOX PARAMATER CHOICES FOR EXECUTION OF THE MESSAGE BOX
     Dim btnOut As MessageBoxButtons                      'Holds the values of the three different button types
@@ -21,7 +20,6 @@ Public Class Form1
     Dim optOut As MessageBoxOptions                      'Holds the values of the Messagebox options.
 
     'HOLDS THE VALUES OF THE RADIO BUTTONS ON THE USER INTERFACE BETWEEN THE DIFFERENT GROUPBOXES
-    Dim optAnd As MessageBoxOptions
     ''' <summary>
     ''' Must match how many of cbOpt1..cbOpt4 are checked. Only the cbOpt handlers change it.
     ''' </summary>
@@ -36,7 +34,6 @@ Public Class Form1
     ''''''''''''''''''''''''''''''''''''''''''
     Dim LabelArray(7) As Label                           'Holds the labels displaying the return in the user interface, so labels can be nicely hilighted red by color changing the foreground and background screen.
 
-    Dim handler As HelpEventHandler
     'Subroutines
 
     Public Sub Update_Text_Box()
